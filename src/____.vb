@@ -12,6 +12,9 @@ Public Class 欢迎界面
         AddHandler Me.MouseDown, AddressOf Me_MouseDown
     End Sub
 
+    Private Sub Me_MouseDown(sender As Object, e As MouseEventArgs)
+        mouseOffset = New Point(-e.X, -e.Y)
+    End Sub
     Private Sub Me_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
 
         If e.Button = Windows.Forms.MouseButtons.Left Then

@@ -39,6 +39,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost/")>  _
+        Public ReadOnly Property 网址() As String
+            Get
+                Return CType(Me("网址"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
