@@ -153,6 +153,7 @@ Module 进度条
                                 jindushuju = jindushuju + 10
                             Else
                                 MsgBox("請手動將" & 欢迎界面.lujingtext.Text & "\Data\Audio下的xx-xx(x為任一英文字母)改為ch-tra")
+                                jindushuju = jindushuju + 10
                             End If
                         End If
                     End If
@@ -171,7 +172,7 @@ Module 进度条
                     Case True
 
                         Shell("cmd.exe /c del TMCHT.exe /f /s /q", vbMinimizedFocus)
-
+                        jindushuju = jindushuju + 20
                     Case Else
                         Select Case shifouchunzaiziti
                             Case False
@@ -185,6 +186,7 @@ Module 进度条
                             Case False
                                 GoTo 未知11
                         End Select
+                        jindushuju = jindushuju + 20
                         GoTo 成功
                         '出现未知的错误
 未知11:                 MsgBox("WOW，你很幸運！恭喜你出錯了，重新安裝漢化補丁可以解決問題！")
