@@ -464,12 +464,12 @@ Module 进度条
         End Try
         Select Case 欢迎界面.jiantiAZ
             Case False
-                ' When innnn is False the values go under Wow6432Node. When it is True they go
+                ' When innnn is True the values go under Wow6432Node. When it is False they go
                 ' directly under SOFTWARE. Both game keys, TheMovies and TheMovies Stunts &
                 ' Effects, get LanguageCode and Language, but only TheMovies gets
                 ' LHProductLanguage.
                 Select Case innnn
-                    Case False
+                    Case plat
                         ' Registry.SetValue creates the key if it is missing, stores these values
                         ' as strings, and throws if the process cannot write under
                         ' HKEY_LOCAL_MACHINE.
@@ -478,7 +478,7 @@ Module 进度条
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies", "LHProductLanguage", "CH-TRA")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies Stunts & Effects", "LanguageCode", "CHT")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies Stunts & Effects", "Language", "1028")
-                    Case plat
+                    Case False
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Lionhead Studios Ltd\TheMovies", "LanguageCode", "CHT")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Lionhead Studios Ltd\TheMovies", "Language", "1028")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Lionhead Studios Ltd\TheMovies", "LHProductLanguage", "CH-TRA")
@@ -489,13 +489,13 @@ Module 进度条
             ' plat is the local True, so this case is the simplified branch.
             Case plat
                 Select Case innnn
-                    Case False
+                    Case plat
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies", "LanguageCode", "CHS")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies", "Language", "2052")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies", "LHProductLanguage", "ch-si")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies Stunts & Effects", "LanguageCode", "CHS")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies Stunts & Effects", "Language", "2052")
-                    Case plat
+                    Case False
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Lionhead Studios Ltd\TheMovies", "LanguageCode", "CHS")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Lionhead Studios Ltd\TheMovies", "Language", "2052")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Lionhead Studios Ltd\TheMovies", "LHProductLanguage", "ch-si")
