@@ -453,10 +453,12 @@ Module 进度条
         Dim plat As Boolean = True
         Dim innnn As Boolean = False
         Try
-            ' This reads as (OpenSubKey(...) Is Nothing) = False, so innnn becomes True only when
-            ' the Wow6432Node key exists. OpenSubKey returns Nothing when the key is absent.
-            If My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node") Is Nothing = False Then
+            ' This reads as (wow Is Nothing) = False, so innnn becomes True only when the
+            ' Wow6432Node key exists. OpenSubKey returns Nothing when the key is absent.
+            Dim wow = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node")
+            If wow Is Nothing = False Then
                 innnn = True               '64位
+                wow.Close()
             End If
         Finally
             ' Runs whether or not OpenSubKey throws. Any exception still propagates to the caller.
