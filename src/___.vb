@@ -81,9 +81,8 @@ Module 进度条
                 Dim shifouchunzaiziti As Boolean
                 Dim shifouchunzaiwenben As Boolean
                 Dim shifouchunzairanhua As Boolean
-                ' If the unpacked installer is still present, it is deleted and the result is
-                ' taken as success without checking fonts, text or language.txt. Only when it is
-                ' gone are those three checked.
+                ' If the unpacked installer is still present, it is deleted first. Fonts, text and
+                ' language.txt are checked either way.
                 shifouanzhuangchengxu = My.Computer.FileSystem.FileExists("TMCHS.exe")
                 shifouchunzaiziti = My.Computer.FileSystem.DirectoryExists(欢迎界面.lujingtext.Text & "\Data\fonts\ch-si")
                 shifouchunzaiwenben = My.Computer.FileSystem.DirectoryExists(欢迎界面.lujingtext.Text & "\Data\text\ch-si")
@@ -94,10 +93,9 @@ Module 进度条
                         ' Shell returns without waiting for cmd to finish. /s also deletes files
                         ' with this name in subfolders of the working directory.
                         Shell("cmd.exe /c del TMCHS.exe /f /s /q", vbMinimizedFocus)
-                        ' On this path the simplified total is 20+10+20+20+10+20 = 100.
-                        jindushuju = jindushuju + 20
+                        GoTo 检查
                     Case Else
-                        Select Case shifouchunzaiziti
+检查:                   Select Case shifouchunzaiziti
                             Case False
                                 ' Any one missing fonts, text or language.txt item sends control
                                 ' to the failure message.
@@ -111,6 +109,7 @@ Module 进度条
                             Case False
                                 GoTo 未知
                         End Select
+                        ' On success the simplified total is 20+10+20+20+10+20 = 100.
                         jindushuju = jindushuju + 20
                         ' Skips the failure block and goes to the shared success screen.
                         GoTo 成功
@@ -172,9 +171,9 @@ Module 进度条
                     Case True
 
                         Shell("cmd.exe /c del TMCHT.exe /f /s /q", vbMinimizedFocus)
-                        jindushuju = jindushuju + 20
+                        GoTo 检查11
                     Case Else
-                        Select Case shifouchunzaiziti
+检查11:                 Select Case shifouchunzaiziti
                             Case False
                                 GoTo 未知11
                         End Select

@@ -1,12 +1,17 @@
 Public Class 安装Tests
 
     ' Makes a working folder and a game folder holding Data\Audio\<音频>, then confirms the
-    ' install of the chosen script as a user does. Returns the game folder.
-    Function 安装(简体 As Boolean, 音频 As String) As String
+    ' install of the chosen script as a user does. Returns the game folder. With 装不全, a file
+    ' named Data\fonts left in the working folder stops the installer before it writes anything.
+    Function 安装(简体 As Boolean, 音频 As String, Optional 装不全 As Boolean = False) As String
         Dim 根 = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Dim 游戏 = Path.Combine(根, "game")
         Directory.CreateDirectory(Path.Combine(游戏, "Data", "Audio", 音频))
         Directory.CreateDirectory(Path.Combine(根, "work"))
+        If 装不全 Then
+            Directory.CreateDirectory(Path.Combine(根, "work", "Data"))
+            File.WriteAllText(Path.Combine(根, "work", "Data", "fonts"), "")
+        End If
         Environment.CurrentDirectory = Path.Combine(根, "work")
         清空游戏键()
         进度条.jindushuju = 0
@@ -47,6 +52,20 @@ Public Class 安装Tests
     Sub 音频已是该文体时算作完成()
         确认装好(安装(True, "ch-si"), "ch-si", "TMCHS.exe", "安装完成", "CHS", "2052")
         确认装好(安装(False, "ch-tra"), "ch-tra", "TMCHT.exe", "安裝完成", "CHT", "1028")
+    End Sub
+
+    <Fact>
+    Sub queding_安装器没装全时报错_不算完成()
+        For Each 简体 In {True, False}
+            Dim 游戏 As String = Nothing
+            Assert.Equal(1, 应答消息框(Sub() 游戏 = 安装(简体, "en-uk", 装不全:=True)))
+            Assert.False(Directory.Exists(Path.Combine(游戏, "Data", "text")))
+            Assert.False(MyProject.Forms.欢迎界面.successl.Visible)
+            Assert.True(MyProject.Forms.欢迎界面.anzhuang.Visible)
+            Assert.True(MyProject.Forms.欢迎界面.back.Visible)
+            Assert.False(MyProject.Forms.网页窗口.Visible)
+            Assert.True(等到(Function() Not File.Exists(If(简体, "TMCHS.exe", "TMCHT.exe"))))
+        Next
     End Sub
 
     <Fact>

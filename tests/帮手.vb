@@ -32,6 +32,22 @@ Module 帮手
         End Using
     End Sub
 
+    ' Runs 动作, pressing OK on each message box it shows as a user does, and counts them.
+    Function 应答消息框(动作 As Action) As Integer
+        Dim 次数 = 0
+        Using 定时器 As New Timer With {.Interval = 300}
+            AddHandler 定时器.Tick, Sub()
+                                        For Each 窗 In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                            窗.Close()
+                                            次数 += 1
+                                        Next
+                                    End Sub
+            定时器.Start()
+            动作()
+        End Using
+        Return 次数
+    End Function
+
     ' Waits for what another process or the window manager does, handling the window's events meanwhile.
     Function 等到(条件 As Func(Of Boolean)) As Boolean
         For i = 1 To 300
