@@ -13,22 +13,20 @@ Module 进度条
         openexe()
     End Sub
     Sub openexe()
-        ' Local True used as a Case value, so "Case jiantiAZ" matches when 欢迎界面.jiantiAZ is True
-        ' (simplified). False selects the traditional files.
-        Dim jiantiAZ As Boolean = True
+        ' True selects the simplified files, False the traditional ones.
         Select Case 欢迎界面.jiantiAZ
             Case False
-                Dim resName = My.Resources.TMCHT
+                Dim resBytes = My.Resources.TMCHT
                 ' FileMode.Create writes into the current working directory and overwrites any
                 ' existing TMCHT.exe there.
                 Dim fs = New System.IO.FileStream("TMCHT.exe", System.IO.FileMode.Create)
-                fs.Write(resName, 0, resName.Length)
+                fs.Write(resBytes, 0, resBytes.Length)
                 fs.Close()
                 jindushuju = jindushuju + 20
-            Case jiantiAZ
-                Dim resName = My.Resources.TMCHS
+            Case True
+                Dim resBytes = My.Resources.TMCHS
                 Dim fs = New System.IO.FileStream("TMCHS.exe", System.IO.FileMode.Create)
-                fs.Write(resName, 0, resName.Length)
+                fs.Write(resBytes, 0, resBytes.Length)
                 fs.Close()
                 jindushuju = jindushuju + 20
         End Select
@@ -41,8 +39,6 @@ Module 进度条
                 ' Blocks until the installer process exits. The Data folder is moved only after
                 ' that.
                 TMCHS.WaitForExit()
-                Dim ex As Integer
-                ex = TMCHS.ExitCode
                 TMCHS.Close()
                 TMCHS.Dispose()
                 jindushuju = jindushuju + 20
@@ -126,12 +122,10 @@ Module 进度条
             Case False
                 zhuce()
                 jindushuju = jindushuju + 10
-                Dim TMCHS = Process.Start("TMCHT.exe")
-                TMCHS.WaitForExit()
-                Dim ex As Integer
-                ex = TMCHS.ExitCode
-                TMCHS.Close()
-                TMCHS.Dispose()
+                Dim TMCHT = Process.Start("TMCHT.exe")
+                TMCHT.WaitForExit()
+                TMCHT.Close()
+                TMCHT.Dispose()
                 ' Running total here is 20+10+20 = 50.
                 jindushuju = jindushuju + 20
                 My.Computer.FileSystem.MoveDirectory("Data", 欢迎界面.lujingtext.Text & "\Data", True)
@@ -207,7 +201,7 @@ Module 进度条
                 欢迎界面.jindutiao.Visible = False
                 欢迎界面.successl.Visible = True
                 欢迎界面.back.Visible = True
-            Case jiantiAZ
+            Case True
                 欢迎界面.successl.Text = "安装完成"
                 欢迎界面.jindubi.Visible = False
                 欢迎界面.jindutiao.Visible = False
@@ -449,14 +443,13 @@ Module 进度条
     ''' a Wow6432Node key exists.
     ''' </summary>
     Sub zhuce()
-        Dim plat As Boolean = True
-        Dim innnn As Boolean = False
+        Dim shi64wei As Boolean = False
         Try
-            ' This reads as (wow Is Nothing) = False, so innnn becomes True only when the
-            ' Wow6432Node key exists. OpenSubKey returns Nothing when the key is absent.
+            ' shi64wei becomes True only when the Wow6432Node key exists. OpenSubKey returns Nothing
+            ' when the key is absent.
             Dim wow = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node")
-            If wow Is Nothing = False Then
-                innnn = True               '64位
+            If wow IsNot Nothing Then
+                shi64wei = True               '64位
                 wow.Close()
             End If
         Finally
@@ -465,12 +458,12 @@ Module 进度条
         End Try
         Select Case 欢迎界面.jiantiAZ
             Case False
-                ' When innnn is True the values go under Wow6432Node. When it is False they go
+                ' When shi64wei is True the values go under Wow6432Node. When it is False they go
                 ' directly under SOFTWARE. Both game keys, TheMovies and TheMovies Stunts &
                 ' Effects, get LanguageCode and Language, but only TheMovies gets
                 ' LHProductLanguage.
-                Select Case innnn
-                    Case plat
+                Select Case shi64wei
+                    Case True
                         ' Registry.SetValue creates the key if it is missing, stores these values
                         ' as strings, and throws if the process cannot write under
                         ' HKEY_LOCAL_MACHINE.
@@ -487,10 +480,10 @@ Module 进度条
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Lionhead Studios Ltd\TheMovies Stunts & Effects", "Language", "1028")
                 End Select
 
-            ' plat is the local True, so this case is the simplified branch.
-            Case plat
-                Select Case innnn
-                    Case plat
+            ' The simplified branch.
+            Case True
+                Select Case shi64wei
+                    Case True
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies", "LanguageCode", "CHS")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies", "Language", "2052")
                         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies", "LHProductLanguage", "ch-si")
