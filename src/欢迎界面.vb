@@ -205,10 +205,10 @@ Public Class 欢迎界面
         ' The plain key is tried first, then Wow6432Node, where 64-bit Windows keeps the entries
         ' of 32-bit programs. GetValue gives Nothing both for a missing key and, with this
         ' default, for a missing value.
-        Dim GamePath As String = CType(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Lionhead Studios Ltd\TheMovies Stunts & Effects", "InstallPath", Nothing), String)
+        Dim GamePath As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Lionhead Studios Ltd\TheMovies Stunts & Effects", "InstallPath", Nothing)
 
         If GamePath Is Nothing Then
-            GamePath = CType(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies Stunts & Effects", "InstallPath", Nothing), String)
+            GamePath = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lionhead Studios Ltd\TheMovies Stunts & Effects", "InstallPath", Nothing)
             If GamePath Is Nothing Then
                 Select Case jiantiAZ
                     Case True
