@@ -2,8 +2,6 @@
 ' Resources.resx takes this program as both. The name it was started under picks the script:
 ' it unpacks into its working folder a Data folder holding fonts\<lang>, text\<lang> and
 ' language.txt, with <lang> ch-si for TMCHS and ch-tra for TMCHT.
-Imports System.IO
-
 Module Installer
     Sub Main()
         Dim lang = If(Path.GetFileNameWithoutExtension(Reflection.Assembly.GetEntryAssembly().Location).ToUpper() = "TMCHT", "ch-tra", "ch-si")
